@@ -10,6 +10,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class ip_ippackagedetails_aspx
         Inherits Global.IP_IPPackageDetails
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
 
@@ -706,7 +707,7 @@ Namespace ASP
             __ctrl.TemplateControl = Me
             __ctrl.ID = "divItemSelection"
             CType(__ctrl, IAttributeAccessor).SetAttribute("class", "LGBorder LGShadow")
-            CType(__ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 0px; height: 147px; overflow: auto; width: 100%; padding-top: 0%;box-sizing: border-box;padding-top: 2px;")
+            CType(__ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 0px; height: 147px; overflow: auto; width: 100%; box-sizing: border-box;padding-top: 2px;")
             Dim __ctrl1 As Repeater
             Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
@@ -1187,7 +1188,6 @@ Namespace ASP
             Me.UpdatePanel1 = __ctrl
             __ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control3))
             __ctrl.ID = "UpdatePanel1"
-            CType(__ctrl, IAttributeAccessor).SetAttribute("style", "height: 100%; width: 100%; box-sizing: border-box;")
             Me.__BuildControl__control44(__ctrl.Triggers)
             Return __ctrl
         End Function
