@@ -6,8 +6,13 @@ cd "$(dirname "$0")"
 top=$PWD
 dotnet build src/App.vbproj -nologo -v q
 mkdir -p run
-for pid in run/*.pid; do [ -f "$pid" ] && kill "$(cat "$pid")" 2>/dev/null || true; rm -f "$pid"; done
-sleep 1
+for pidfile in run/*.pid; do
+    [ -f "$pidfile" ] || continue
+    pid=$(cat "$pidfile")
+    kill "$pid" 2>/dev/null || true
+    while kill -0 "$pid" 2>/dev/null; do sleep 0.2; done
+    rm -f "$pidfile"
+done
 if [ ! -d run/db ]; then
     mariadb-install-db --user=root --datadir="$top/run/db" --auth-root-authentication-method=normal > run/mariadb-install.log
 fi
