@@ -23,7 +23,7 @@ Namespace Cylaza.Mediware.CAS.Domain
             If erString <> "" Then
                 Return "False"
             End If
-            If dt.Rows.Count = 0 OrElse IsDBNull(dt.Rows(0)("due")) OrElse dt.Rows(0)("due") = 0 Then
+            If IsDBNull(dt.Rows(0)("due")) OrElse dt.Rows(0)("due") = 0 Then
                 Return "0"
             End If
             Return dt.Rows(0)("due").ToString()
