@@ -90,6 +90,7 @@ Partial Class IP_IPPackageDetails
             gen.RunScript(Me, "adjustHeight();", False)
         Catch ex As Exception
             _genfun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            _genfun.RunScript(Me, "ShowError('Error','Failed to Load Results');", False)
         End Try
     End Sub
     Private Sub CheckRights()
@@ -164,11 +165,10 @@ Partial Class IP_IPPackageDetails
                 If dtbl.Rows.Count > 0 Then
                     stMsg = dtbl.Rows(0)("PtMsg").ToString()
                     dtmsg = dtbl.Rows(0)("PTC_STOP").ToString()
-                    If dtmsg = "Y" Then
-                        Dim msgresult As MsgBoxResult = MsgBox("This patient already blocked, Do you want to continue", MsgBoxStyle.YesNo, "Blocked Patient")
-                        If msgresult = vbNo Then
-                            Return False
-                        End If
+                    If dtmsg = "Y" AndAlso patidvalidate.Value <> txtPatientID.Value Then
+                        ' The clerk answers in the browser: Yes marks this patient as confirmed and searches again.
+                        RunScript("if (confirm('This patient already blocked, Do you want to continue')) { $('#patidvalidate').val($('#txtPatientID').val()); $('#btSearch').click(); }", True)
+                        Return False
                     End If
                 End If
             End If

@@ -107,11 +107,14 @@ Public Class PackagePageTests
     End Sub
 
     <Fact>
-    Public Sub SearchOfBlockedPatientShowsThePromptAndListsPackages()
+    Public Sub SearchOfBlockedPatientAsksFirstAndListsPackagesOnceConfirmed()
         TestData.Run("INSERT INTO patientblock VALUES ('TS00000001', 'Y', 'Unpaid bills')")
         Dim s As PageSession = Search("TS00000001")
-        Assert.Contains("alert('Blocked Patient\nThis patient already blocked, Do you want to continue');", s.Html)
-        Assert.DoesNotContain("Failed to Load Results", s.Html)
+        Assert.Contains("if (confirm('This patient already blocked, Do you want to continue'))", s.Html)
+        Assert.Empty(s.Inputs("hdnbmno"))
+        ' What Yes does in the browser: the patient number into patidvalidate, then btSearch again.
+        s.PostBack("__EVENTTARGET", "btSearch", "patidvalidate", "TS00000001")
+        Assert.DoesNotContain("confirm(", s.Html)
         Assert.Equal(2, s.Inputs("hdnbmno").Count)
     End Sub
 
