@@ -232,10 +232,10 @@ Partial Class IP_IPPackageDetails
             Dim closeBLL As New Cylaza.Mediware.CAS.Domain.BillingBLL
             With rptProcedureView
                 For l As Integer = 0 To rptProcedureView.Items.Count - 1
-                    Dim packDto As New Cylaza.Mediware.CAS.Core.PackageUpdateDto, strSlno As String, gclsno As Label
-                    strSlno = DirectCast(rptProcedureView.Items(l).FindControl("chkclose"), CheckBox).Checked
-                    gclsno = DirectCast(rptProcedureView.Items(l).FindControl("lblSlno"), Label)
-                    If strSlno = "True" And gclsno.Text = "Pending" Then
+                    Dim packDto As New Cylaza.Mediware.CAS.Core.PackageUpdateDto, strChecked As String, lblStatus As Label
+                    strChecked = DirectCast(rptProcedureView.Items(l).FindControl("chkclose"), CheckBox).Checked
+                    lblStatus = DirectCast(rptProcedureView.Items(l).FindControl("lblSlno"), Label)
+                    If strChecked = "True" And lblStatus.Text = "Pending" Then
                         Dim hidbmccount As String, hidpdcode As String
                         hidbmccount = DirectCast(rptProcedureView.Items(l).FindControl("hidbmccount"), HiddenField).Value
                         hidpdcode = DirectCast(rptProcedureView.Items(l).FindControl("hidpdcode"), HiddenField).Value
@@ -279,13 +279,13 @@ Partial Class IP_IPPackageDetails
             Dim chkclosecount As Integer = 0, count As Integer = 0
             With rptProcedureView
                 For l As Integer = 0 To rptProcedureView.Items.Count - 1
-                    Dim strSlno As String, gclsno As Label
-                    strSlno = DirectCast(rptProcedureView.Items(l).FindControl("chkclose"), CheckBox).Checked
-                    gclsno = DirectCast(rptProcedureView.Items(l).FindControl("lblSlno"), Label)
-                    If strSlno = "True" And gclsno.Text = "Pending" Then
+                    Dim strChecked As String, lblStatus As Label
+                    strChecked = DirectCast(rptProcedureView.Items(l).FindControl("chkclose"), CheckBox).Checked
+                    lblStatus = DirectCast(rptProcedureView.Items(l).FindControl("lblSlno"), Label)
+                    If strChecked = "True" And lblStatus.Text = "Pending" Then
                         chkclosecount = chkclosecount + 1
                     End If
-                    If strSlno = "True" And gclsno.Text = "Completed" Then
+                    If strChecked = "True" And lblStatus.Text = "Completed" Then
                         count = count + 1
                     End If
                 Next
